@@ -70,4 +70,107 @@ Partial Public Class Form1
         Return 0
     End Function
 
+    ''' <summary>
+    ''' Shows the profile's value of each list entry in that entry's control. A control whose name
+    ''' the profile lacks keeps what it shows.
+    ''' </summary>
+    Private Sub load_profile_data_into_window(ByRef profile As botprofile, ByRef list As profilelist)
+        For i = 0 To list.num_configs - 1
+            For j = 0 To profile.numkeyvalues - 1
+                If profile.keyvalues(j).name = list.configs(i).name Then
+                    list.configs(i).value = profile.keyvalues(j).value
+                    If list.configs(i).slider IsNot Nothing Then
+                        list.configs(i).slider.Value = list.configs(i).value
+                    ElseIf list.configs(i).textbox IsNot Nothing Then
+                        list.configs(i).textbox.Text = list.configs(i).value
+                    Else
+                        list.configs(i).combobox.combobox.SelectedIndex = findClassIndex(list.configs(i).combobox.comboarray, list.configs(i).value)
+                    End If
+                End If
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Copies each list entry's control into the profile's pair of that name, adding the pair when
+    ''' the profile has none. Other pairs stay as they are.
+    ''' </summary>
+    Private Sub save_profile_data_from_window(ByRef profile As botprofile, ByRef list As profilelist)
+        Dim found As Boolean
+        For i = 0 To list.num_configs - 1
+            If list.configs(i).slider IsNot Nothing Then
+                list.configs(i).value = list.configs(i).slider.Value
+            ElseIf list.configs(i).textbox IsNot Nothing Then
+                list.configs(i).value = list.configs(i).textbox.Text
+            Else
+                list.configs(i).value = list.configs(i).combobox.comboarray(list.configs(i).combobox.combobox.SelectedIndex)
+            End If
+            found = False
+            For j = 0 To profile.numkeyvalues - 1
+                If profile.keyvalues(j).name = list.configs(i).name Then
+                    profile.keyvalues(j).value = list.configs(i).value
+                    found = True
+                End If
+            Next
+            If Not found Then
+                add_key_value(profile, list.configs(i).name, list.configs(i).value)
+            End If
+        Next
+    End Sub
+
+    Private Sub add_profile_config(ByRef list As profilelist, ByVal name As String, ByVal control As Object)
+        ReDim Preserve list.configs(list.num_configs)
+        list.configs(list.num_configs).name = name
+        list.configs(list.num_configs).slider = TryCast(control, TrackBar)
+        list.configs(list.num_configs).textbox = TryCast(control, TextBox)
+        If TypeOf control Is profilecombobox Then
+            list.configs(list.num_configs).combobox = control
+        End If
+        list.num_configs = list.num_configs + 1
+    End Sub
+
+    Private Sub add_config(ByVal objtype As Integer, ByVal control As Control, ByVal defaultvalue As String, Optional ByVal name As String = "")
+        ReDim Preserve config(num_configs)
+        If name = "" Then
+            name = "rcbot_" & control.Name.ToLower()
+        End If
+        config(num_configs).name = name
+        config(num_configs).objtype = objtype
+        config(num_configs).checkbox = TryCast(control, CheckBox)
+        config(num_configs).textbox = TryCast(control, TextBox)
+        config(num_configs).slider = TryCast(control, TrackBar)
+        config(num_configs).defaultvalue = defaultvalue
+        config(num_configs).value = defaultvalue
+        num_configs = num_configs + 1
+    End Sub
+
+    Private Sub updateConfigValuesToWindow()
+        For i = 0 To num_configs - 1
+            Select Case config(i).objtype
+                Case OBJ_CHECK
+                    config(i).checkbox.Checked = (config(i).value = "1")
+                Case OBJ_TEXT
+                    config(i).textbox.Text = config(i).value
+                Case OBJ_TRACK
+                    config(i).slider.Value = config(i).value
+            End Select
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Reads each config value back from its control, the reverse of updateConfigValuesToWindow.
+    ''' </summary>
+    Private Sub updateConfigValuesFromWindow()
+        For i = 0 To num_configs - 1
+            Select Case config(i).objtype
+                Case OBJ_CHECK
+                    config(i).value = IIf(config(i).checkbox.Checked, "1", "0")
+                Case OBJ_TEXT
+                    config(i).value = config(i).textbox.Text
+                Case OBJ_TRACK
+                    config(i).value = config(i).slider.Value
+            End Select
+        Next
+    End Sub
+
 End Class

@@ -317,4 +317,193 @@ Partial Public Class Form1
 
         End If
     End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Dim regKey As RegistryKey
+
+        lver.Text = "Version : " & ver
+
+        regKey = Registry.CurrentUser.OpenSubKey("Software\RCBot2\")
+        If regKey IsNot Nothing Then
+            rcbot2_path = regKey.GetValue("path")
+            regKey.Close()
+        End If
+        TextBox1.Text = rcbot2_path
+
+        regKey = Registry.CurrentUser.OpenSubKey("Software\Valve\Steam\")
+        If regKey IsNot Nothing Then
+            steamfolder_filename = regKey.GetValue("SteamExe")
+            regKey.Close()
+        End If
+        steamfolder.Text = steamfolder_filename
+
+        modification.SelectedIndex = 0
+        pclass.SelectedIndex = 0
+
+        add_config(OBJ_CHECK, CheckBox2, "0", "rcbot_addbots")
+        For Each checkbox As CheckBox In {voice_commands, aimsmoothing, meleeonly, changeclasses, move_obj, CustomLoadouts, messaround, taunt}
+            add_config(OBJ_CHECK, checkbox, "0")
+        Next
+        add_config(OBJ_TRACK, rcbot_skill, rcbot_skill.Value, "rcbot_skill")
+        add_config(OBJ_TRACK, rcbot_anglespeed, rcbot_anglespeed.Value, "rcbot_anglespeed")
+        add_config(OBJ_TRACK, defendrate, defendrate.Value)
+        Dim textboxes() As TextBox = {min_bots, max_bots, avoid_radius, avoid_strength, min_cc_time, max_cc_time, scout_dj, heavyaimoffset, move_dist, sentry_kpm, disp_health, tele_tpm, disptime, sentrytime, teletime}
+        Dim textdefaults() As String = {"0", "32", "80", "100", "60", "180", "0.2", "0.5", "800", "1", "100", "1", "120", "120", "120"}
+        For i = 0 To UBound(textboxes)
+            add_config(OBJ_TEXT, textboxes(i), textdefaults(i))
+        Next
+
+        add_profile_config(botprofilelist, "name", pname)
+        add_profile_config(botprofilelist, "model", pmodel)
+        add_profile_config(botprofilelist, "class", create_profile_combo_box(pclass, gClassArray))
+        add_profile_config(botprofilelist, "visionticks", pvisrevs)
+        add_profile_config(botprofilelist, "visionticks_clients", pvisrevsclients)
+        add_profile_config(botprofilelist, "pathticks", ppathrevs)
+        add_profile_config(botprofilelist, "braveness", pbraveness)
+        add_profile_config(botprofilelist, "aim_skill", paimskill)
+        add_profile_config(botprofilelist, "sensitivity", psensitivity)
+
+        read_config_and_profiles()
+        updateConfigValuesToWindow()
+        currentprofile = 0
+        updatecurrentprofile_to_window()
+    End Sub
+
+    ''' <summary>
+    ''' config.ini holds one "name value" line a setting; a line whose name is no setting is an extra.
+    ''' Profiles are read from profiles\1.ini, 2.ini, ... up to the first missing number.
+    ''' </summary>
+    Private Sub read_config_and_profiles()
+        Dim filename As String = rcbot2_path & "\config\config.ini"
+        Dim name As String
+        Dim found As Boolean
+        Dim n As Integer = 1
+
+        If File.Exists(filename) Then
+            For Each line As String In File.ReadAllLines(filename)
+                name = line.Split(" "c)(0)
+                found = False
+                For i = 0 To num_configs - 1
+                    If config(i).name = name Then
+                        config(i).value = line.Substring(name.Length).Trim()
+                        found = True
+                    End If
+                Next
+                If Not found And line.Trim() <> "" Then
+                    extralist.Items.Add(line)
+                End If
+            Next
+        End If
+
+        While File.Exists(rcbot2_path & "\profiles\" & n & ".ini")
+            Dim profile As botprofile = New botprofile
+            For Each line As String In File.ReadAllLines(rcbot2_path & "\profiles\" & n & ".ini")
+                Dim pair() As String = line.Split(New Char() {"="c}, 2)
+                If pair.Length = 2 Then
+                    add_key_value(profile, pair(0).Trim(), pair(1).Trim())
+                End If
+            Next
+            add_bot_profile(botprofilelist, profile)
+            n = n + 1
+        End While
+    End Sub
+
+    ''' <summary>
+    ''' Writes config.ini (the settings, then the extras) and every profile, and deletes numbered
+    ''' profile files past the count, so a removed profile stays removed.
+    ''' </summary>
+    Private Sub save_config_and_profiles()
+        Dim lines As New List(Of String)
+        Dim n As Integer
+
+        If profileedited And currentprofile < botprofilelist.num_profiles Then
+            save_profile_data_from_window(botprofilelist.botprofiles(currentprofile), botprofilelist)
+        End If
+
+        updateConfigValuesFromWindow()
+        For i = 0 To num_configs - 1
+            lines.Add(config(i).name & " " & config(i).value)
+        Next
+        For Each extra As String In extralist.Items
+            lines.Add(extra)
+        Next
+        File.WriteAllLines(rcbot2_path & "\config\config.ini", lines)
+
+        For n = 1 To botprofilelist.num_profiles
+            lines.Clear()
+            For j = 0 To botprofilelist.botprofiles(n - 1).numkeyvalues - 1
+                lines.Add(botprofilelist.botprofiles(n - 1).keyvalues(j).name & " = " & botprofilelist.botprofiles(n - 1).keyvalues(j).value)
+            Next
+            File.WriteAllLines(rcbot2_path & "\profiles\" & n & ".ini", lines)
+        Next
+        While File.Exists(rcbot2_path & "\profiles\" & n & ".ini")
+            File.Delete(rcbot2_path & "\profiles\" & n & ".ini")
+            n = n + 1
+        End While
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' App ids by position in the modification list: Half-Life 2 Deathmatch, Team Fortress 2 and
+        ' Day of Defeat: Source.
+        Dim appids() As String = {"", "320", "440", "300"}
+
+        If modification.SelectedIndex = 0 Then
+            MsgBox("Select a modification", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+
+        save_config_and_profiles()
+        Process.Start(steamfolder_filename, "-applaunch " & appids(modification.SelectedIndex))
+        Close()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim dialog As New OpenFileDialog
+
+        If dialog.ShowDialog() = DialogResult.OK Then
+            steamfolder_filename = dialog.FileName
+            steamfolder.Text = steamfolder_filename
+        End If
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        save_config_and_profiles()
+        Close()
+    End Sub
+
+    Private Sub ppathrevs_Scroll(sender As Object, e As EventArgs) Handles ppathrevs.Scroll
+        profileedited = True
+    End Sub
+
+    Private Sub TabPage1_Click(sender As Object, e As EventArgs) Handles TabPage1.Click
+
+    End Sub
+
+    Private Sub TabPage5_Click(sender As Object, e As EventArgs) Handles TabPage5.Click
+
+    End Sub
+
+    Private Sub disp_health_TextChanged(sender As Object, e As EventArgs) Handles disp_health.TextChanged
+
+    End Sub
+
+    Private Sub disptime_TextChanged(sender As Object, e As EventArgs) Handles disptime.TextChanged
+
+    End Sub
+
+    Private Sub heavyaimoffset_TextChanged(sender As Object, e As EventArgs) Handles heavyaimoffset.TextChanged
+
+    End Sub
+
+    Private Sub max_cc_time_TextChanged(sender As Object, e As EventArgs) Handles max_cc_time.TextChanged
+
+    End Sub
+
+    Private Sub move_dist_TextChanged(sender As Object, e As EventArgs) Handles move_dist.TextChanged
+
+    End Sub
+
+    Private Sub tele_tpm_TextChanged(sender As Object, e As EventArgs) Handles tele_tpm.TextChanged
+
+    End Sub
 End Class
