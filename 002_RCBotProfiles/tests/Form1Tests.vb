@@ -3,10 +3,12 @@ Public Class Form1Tests
 
     ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
     ReadOnly form As New Form1()
+    ReadOnly settings As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\RCBot2\")
+    ReadOnly userpath As Object = settings.GetValue("path")
 
     ''' <summary>
     ''' An RCBot2 folder of the test's own, named in the registry where the launcher looks for it,
-    ''' with a config.ini and two profiles.
+    ''' with a config.ini and two profiles. Dispose puts the user's folder back.
     ''' </summary>
     Public Sub New()
         Directory.CreateDirectory(Path.Combine(folder, "config"))
@@ -14,11 +16,12 @@ Public Class Form1Tests
         File.WriteAllLines(Path.Combine(folder, "config", "config.ini"), {"rcbot_skill 40", "rcbot_addbots 1", "rcbot_max_bots 10", "rcbot_notice 1"})
         File.WriteAllLines(Path.Combine(folder, "profiles", "1.ini"), {"name = Alpha", "class = 2", "aim_skill = 80", "gravgun_skill = 3"})
         File.WriteAllLines(Path.Combine(folder, "profiles", "2.ini"), {"name = Bravo", "class = -1"})
-        Registry.CurrentUser.CreateSubKey("Software\RCBot2\").SetValue("path", folder)
+        settings.SetValue("path", folder)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         form.Dispose()
+        If userpath IsNot Nothing Then settings.SetValue("path", userpath)
         Directory.Delete(folder, True)
     End Sub
 
