@@ -5,13 +5,15 @@ using System.IO;
 using HookInfoUpdate;
 using Xunit;
 
-public class RCBot2HookInfoUpdateTests
+public class RCBot2HookInfoUpdateTests : IDisposable
 {
     const string GameData = "\"Offsets\" { \"Alpha\" { \"windows\" \"10\" \"linux\" \"11\" } \"Beta\" { \"windows\" \"20\" \"linux\" \"21\" } }";
 
     readonly string folder = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"));
 
     string Ini => Path.Combine(folder, "rcbot2", "config", "hookinfo.ini");
+
+    public void Dispose() => Directory.Delete(folder, true);
 
     // Lays out an install folder whose settings hold two urls elements, each naming one key of the
     // data file plus the extra keys given, then runs the custom action as the installer host does.
