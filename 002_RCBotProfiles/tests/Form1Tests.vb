@@ -119,7 +119,9 @@ Public Class Form1Tests
         Dim steam As String = Path.Combine(folder, "steam")
         File.WriteAllText(steam, "#!/bin/sh" & vbLf & "echo ""$*"" > """ & steam & ".log""" & vbLf)
         Process.Start("chmod", "+x " & steam).WaitForExit()
-        Registry.CurrentUser.CreateSubKey("Software\Valve\Steam\").SetValue("SteamExe", steam)
+        Dim steamkey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Valve\Steam\")
+        Dim usersteam As Object = steamkey.GetValue("SteamExe")
+        steamkey.SetValue("SteamExe", steam)
         form.Show()
         Find("modification").SelectedIndex = 2
         Click("Button1")
@@ -128,6 +130,7 @@ Public Class Form1Tests
             If File.Exists(steam & ".log") Then Exit For
             Threading.Thread.Sleep(100)
         Next
+        If usersteam IsNot Nothing Then steamkey.SetValue("SteamExe", usersteam)
         Assert.Equal("-applaunch 440", File.ReadAllText(steam & ".log").Trim())
         Assert.True(File.Exists(Path.Combine(folder, "config", "config.ini")))
         Assert.False(form.Visible)
