@@ -395,9 +395,9 @@ Partial Public Class Form1
             Next
         End If
 
-        While File.Exists(rcbot2_path & "\profiles\" & n & ".ini")
+        While File.Exists(profile_filename(n))
             Dim profile As botprofile = New botprofile
-            For Each line As String In File.ReadAllLines(rcbot2_path & "\profiles\" & n & ".ini")
+            For Each line As String In File.ReadAllLines(profile_filename(n))
                 Dim pair() As String = line.Split(New Char() {"="c}, 2)
                 If pair.Length = 2 Then
                     add_key_value(profile, pair(0).Trim(), pair(1).Trim())
@@ -407,6 +407,10 @@ Partial Public Class Form1
             n = n + 1
         End While
     End Sub
+
+    Private Function profile_filename(ByVal n As Integer) As String
+        Return rcbot2_path & "\profiles\" & n & ".ini"
+    End Function
 
     ''' <summary>
     ''' Writes config.ini (the settings, then the extras) and every profile, and deletes numbered
@@ -434,10 +438,11 @@ Partial Public Class Form1
             For j = 0 To botprofilelist.botprofiles(n - 1).numkeyvalues - 1
                 lines.Add(botprofilelist.botprofiles(n - 1).keyvalues(j).name & " = " & botprofilelist.botprofiles(n - 1).keyvalues(j).value)
             Next
-            File.WriteAllLines(rcbot2_path & "\profiles\" & n & ".ini", lines)
+            File.WriteAllLines(profile_filename(n), lines)
         Next
-        While File.Exists(rcbot2_path & "\profiles\" & n & ".ini")
-            File.Delete(rcbot2_path & "\profiles\" & n & ".ini")
+        ' n is now num_profiles + 1, the first number past the profiles just written.
+        While File.Exists(profile_filename(n))
+            File.Delete(profile_filename(n))
             n = n + 1
         End While
     End Sub
