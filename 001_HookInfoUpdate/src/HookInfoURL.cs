@@ -32,6 +32,9 @@ namespace HookInfoUpdate
                 do
                 {
                     AllFound = true;
+                    // Each pass adds the lines of every key resolved so far, so only the last pass's
+                    // lines are kept.
+                    RET.Clear();
                     idx = 0;
                     for (; idx < Keys.Count; idx++)
                     {

@@ -249,8 +249,8 @@ Partial Public Class Form1
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles removeextra.Click
         extralist.Items.RemoveAt(extralist.SelectedIndex)
-        removeextra.Enabled = (extralist.Items.Count > 0)
-        changeextra.Enabled = (extralist.Items.Count > 0)
+        removeextra.Enabled = (extralist.SelectedIndex <> -1)
+        changeextra.Enabled = (extralist.SelectedIndex <> -1)
     End Sub
 
     Private Sub extralist_SelectedIndexChanged(sender As Object, e As EventArgs) Handles extralist.SelectedIndexChanged
@@ -259,11 +259,11 @@ Partial Public Class Form1
         If extralist.SelectedIndex <> -1 Then
             value = extralist.Items(extralist.SelectedIndex)
             Dim seperator As Char() = {" "}
-            ' Splits the item on spaces. Element 0 is the name and element 1 is the value, as
-            ' built in the add handler.
-            Dim values() As String = value.Split(seperator)
+            ' Splits the item at its first space. Element 0 is the name and element 1 is the rest,
+            ' the value, as built in the add handler; a command read without a value shows none.
+            Dim values() As String = value.Split(seperator, 2)
             extraname.Text = values(0)
-            extravalue.Text = values(1)
+            extravalue.Text = If(values.Length > 1, values(1), "")
             removeextra.Enabled = True
             changeextra.Enabled = True
         End If

@@ -101,17 +101,24 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ExtrasAddChangeAndRemove()
+        File.AppendAllLines(Path.Combine(folder, "config", "config.ini"), {"rcbot_reload"})
         form.Show()
         Dim extralist As ListBox = Find("extralist")
+        ' A command without a value shows an empty value.
+        extralist.SelectedIndex = 1
+        Assert.Equal("", Find("extravalue").Text)
         Find("extraname").Text = "rcbot_debug"
         Find("extravalue").Text = "1"
         Click("addextra")
-        extralist.SelectedIndex = 1
+        extralist.SelectedIndex = 2
         Find("extravalue").Text = "2"
         Click("changeextra")
-        Assert.Equal({"rcbot_notice 1", "rcbot_debug 2"}, extralist.Items.Cast(Of String)())
+        Assert.Equal({"rcbot_notice 1", "rcbot_reload", "rcbot_debug 2"}, extralist.Items.Cast(Of String)())
         Click("removeextra")
-        Assert.Equal({"rcbot_notice 1"}, extralist.Items.Cast(Of String)())
+        ' Nothing is selected after a remove, so a second remove or a change takes no click.
+        Click("removeextra")
+        Click("changeextra")
+        Assert.Equal({"rcbot_notice 1", "rcbot_reload"}, extralist.Items.Cast(Of String)())
     End Sub
 
     <Fact>
