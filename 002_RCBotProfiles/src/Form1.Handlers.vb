@@ -193,7 +193,7 @@ Partial Public Class Form1
         updatecurrentprofile_to_window()
     End Sub
 
-    Private Sub premove_Click(sender As Object, e As EventArgs) Handles bremove.Click
+    Private Sub bremove_Click(sender As Object, e As EventArgs) Handles bremove.Click
 
         If MsgBox("Are you sure?", MsgBoxStyle.YesNo, "Delete profile") = vbYes Then
 
@@ -227,11 +227,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles extravalue.TextChanged
+    Private Sub extravalue_TextChanged(sender As Object, e As EventArgs) Handles extravalue.TextChanged
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles addextra.Click
+    Private Sub addextra_Click(sender As Object, e As EventArgs) Handles addextra.Click
         If extraname.Text <> "" And extravalue.Text <> "" Then
             ' Each pair is stored as one item, with the name and value joined by a single space.
             extralist.Items.Add(extraname.Text + " " + extravalue.Text)
@@ -241,13 +241,13 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles changeextra.Click
+    Private Sub changeextra_Click(sender As Object, e As EventArgs) Handles changeextra.Click
         extralist.Items(extralist.SelectedIndex) = extraname.Text + " " + extravalue.Text
 
         changeextra.Enabled = (extralist.Items.Count > 0)
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles removeextra.Click
+    Private Sub removeextra_Click(sender As Object, e As EventArgs) Handles removeextra.Click
         extralist.Items.RemoveAt(extralist.SelectedIndex)
         removeextra.Enabled = (extralist.SelectedIndex <> -1)
         changeextra.Enabled = (extralist.SelectedIndex <> -1)
@@ -271,11 +271,11 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles rcbot_skill.Scroll
+    Private Sub rcbot_skill_Scroll(sender As Object, e As EventArgs) Handles rcbot_skill.Scroll
 
     End Sub
 
-    Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim i As Integer
         If MsgBox("Reset all values to default?", MsgBoxStyle.YesNo, "Reset to default?") = vbYes Then
             ' Changes only the in-memory values. updateConfigValuesToWindow then shows them.
@@ -292,7 +292,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button5_Click_1(sender As Object, e As EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Dim regKey As RegistryKey
 
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
