@@ -32,18 +32,18 @@ namespace HookInfoUpdate
         /// </summary>
         static int findOffset(string BaseContent, string key, string OS)
         {
-            int idx = BaseContent.IndexOf("\"" + key + "\"");
-            string BaseContent1 = BaseContent.Substring(idx);
+            int keyIdx = BaseContent.IndexOf("\"" + key + "\"");
+            string fromKey = BaseContent.Substring(keyIdx);
 
-            string toFind1 = "\"" + OS + "\"";
-            int idx1 = BaseContent1.IndexOf(toFind1);
-            string Content2 = BaseContent1.Substring(idx1).Substring(toFind1.Length);
+            string quotedOS = "\"" + OS + "\"";
+            int osIdx = fromKey.IndexOf(quotedOS);
+            string afterOS = fromKey.Substring(osIdx).Substring(quotedOS.Length);
 
             //"159"       "helper_exe"
-            int idx2 = Content2.IndexOf("\"");
-            string Content3 = Content2.Substring(idx2 + 1);
-            int idx3 = Content3.IndexOf("\"");
-            return int.Parse(Content3.Substring(0, idx3));
+            int openQuote = afterOS.IndexOf("\"");
+            string afterQuote = afterOS.Substring(openQuote + 1);
+            int closeQuote = afterQuote.IndexOf("\"");
+            return int.Parse(afterQuote.Substring(0, closeQuote));
         }
     }
 }

@@ -69,7 +69,7 @@ namespace HookInfoUpdate
 
             try
             {
-                List<HookInfoURLs> hull = new List<HookInfoURLs>();
+                List<HookInfoURLs> urlsList = new List<HookInfoURLs>();
 
                 foreach (XElement xmlurls in root.Elements("urls"))
                 {
@@ -91,20 +91,20 @@ namespace HookInfoUpdate
 
                             if (xmlkey.HasElements)
                             {
-                                foreach (XElement frmothr in xmlkey.Elements("other"))
+                                foreach (XElement xmlother in xmlkey.Elements("other"))
                                 {
-                                    int win = int.Parse(frmothr.Attribute("winoffset").Value);
-                                    int lin = int.Parse(frmothr.Attribute("linoffset").Value);
+                                    int win = int.Parse(xmlother.Attribute("winoffset").Value);
+                                    int lin = int.Parse(xmlother.Attribute("linoffset").Value);
 
                                     HookInfoOffset offset = new HookInfoOffset(win, lin, lin);
 
-                                    HookInfoKeyFromOther key_meta = new HookInfoKeyFromOther(
-                                        frmothr.Attribute("hookinfoname").Value,
+                                    HookInfoKeyFromOther keyFromOther = new HookInfoKeyFromOther(
+                                        xmlother.Attribute("hookinfoname").Value,
                                         key, offset);
 
                                     // Each derived key is added right after the key it comes from,
                                     // so that source key comes first in url.Keys.
-                                    url.Keys.Add(key_meta);
+                                    url.Keys.Add(keyFromOther);
                                 }
                             }
                         }
@@ -112,7 +112,7 @@ namespace HookInfoUpdate
                         urls.URLS.Add(url);
                     }
 
-                    hull.Add(urls);
+                    urlsList.Add(urls);
 
                 }
 
@@ -124,10 +124,10 @@ namespace HookInfoUpdate
                         // The variant is picked by the position of the urls element in the
                         // settings file, not by its mod attribute. If the element is missing, the
                         // index throws and nothing is written.
-                        hookInfo = hull[1].FindOffsets();
+                        hookInfo = urlsList[1].FindOffsets();
                         break;
                     case "3":
-                        hookInfo = hull[0].FindOffsets();
+                        hookInfo = urlsList[0].FindOffsets();
                         break;
                     case "1":
                         break;
