@@ -24,7 +24,6 @@ namespace HookInfoUpdate
             using (WebClient wc = new WebClient())
             {
                 string BaseContent = wc.DownloadString(URL);
-                int idx = 0;
                 bool AllFound;
                 // Allows up to Keys.Count passes, enough to resolve a chain of derived keys listed
                 // in any order. With no keys, one pass runs and nothing is returned.
@@ -35,8 +34,7 @@ namespace HookInfoUpdate
                     // Each pass adds the lines of every key resolved so far, so only the last pass's
                     // lines are kept.
                     RET.Clear();
-                    idx = 0;
-                    for (; idx < Keys.Count; idx++)
+                    for (int idx = 0; idx < Keys.Count; idx++)
                     {
                         HookInfoKey item = Keys[idx];
                         item.FindOffset(BaseContent);
